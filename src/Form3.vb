@@ -218,9 +218,9 @@ err012:
             Exit Sub
         Else
             DataGridView1.Enabled = False
-            ' One row is kept here. After sorting, row 0 is hidden and left unnumbered, and the
-            ' timer and Save both skip it.
-            DataGridView1.RowCount = 1
+            ' An empty row is put in at 0 after sorting, since runtimes differ on where empty
+            ' cells sort. Row 0 is hidden and left unnumbered, and the timer and Save both skip it.
+            DataGridView1.Rows.Clear()
             msg = "Error adding title to list."
             For rescnt1 = 1 To YourTopicList.Count
                 If tStr = YourTopicList.Topics(rescnt1).TopicName Then
@@ -249,6 +249,7 @@ err012:
                 ' sort it
                 msg = "Error sorting list."
                 DataGridView1.Sort(Column1, System.ComponentModel.ListSortDirection.Ascending)
+                DataGridView1.Rows.Insert(0, 1)
                 DataGridView1.Rows(0).Visible = False
                 ' Number the Rows
                 msg = "Error numbering list."
