@@ -335,8 +335,8 @@ err014:
                     val = val + 1
                 End If
             Next ctr
-            ' Slot 0 is unused, so the upper bound equals the number of books kept.
-            TempTabList.count = UBound(TempTabList.ResID)
+            ' val - 1 books were kept (none when the tab is already full); slot 0 is unused.
+            TempTabList.count = val - 1
         End If
         Form1.Show()
         Me.Timer1.Enabled = False
@@ -540,9 +540,9 @@ err014:
         Dim RadVal As Integer = 0
         ' Keeps the twelfth button on or before the last topic. With 20 topics, a value of 9 is
         ' pulled back to 8. The reassignment raises ValueChanged again, and that pass relabels the
-        ' buttons.
+        ' buttons. With 12 topics or fewer the value goes back to 0.
         If UBound(TopicRadioButs) + VScrollBar1.Value > YourTopicList.Count Then
-            VScrollBar1.Value = YourTopicList.Count - UBound(TopicRadioButs)
+            VScrollBar1.Value = Math.Max(0, YourTopicList.Count - UBound(TopicRadioButs))
         Else
             If VScrollBar1.Value >= 0 And UBound(TopicRadioButs) + VScrollBar1.Value <= YourTopicList.Count Then
                 UpdateRadioTypes()
