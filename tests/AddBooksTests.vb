@@ -1,5 +1,3 @@
-Imports moreFavs
-
 ''' <summary>
 ''' Drives the main window and the add-books dialog as the program joins them: the default
 ''' instances from My.Forms, on a library file that each test writes and names in LOGOS4_LIBRARY.
