@@ -46,7 +46,7 @@ err012:
         LogosLauncher = New LogosLauncher()
         ' Launch the Application
         Logos = LogosLauncher.Application
-        ' Gives slots 0 to 50, so up to 51 distinct types can be stored.
+        ' Gives slots 0 to 50 to start; more are added as further types are found.
         ReDim OurTypes.ResID(50)
         Form1.RemoveTopItems(ListBox1)
         ' this gets all books
@@ -57,6 +57,7 @@ err012:
         For resCnt = 1 To result.Count
             ResType = result.Item(resCnt - 1).ResourceType
             If Not IsInOurList(ResType) Then
+                If OurTypes.count > UBound(OurTypes.ResID) Then ReDim Preserve OurTypes.ResID(OurTypes.count)
                 OurTypes.ResID(OurTypes.count) = ResType
                 OurTypes.count = OurTypes.count + 1
             End If
@@ -115,7 +116,7 @@ err012:
         Me.TopicRadioButs = New RadioButton() {Nothing, Me.RadioButton1, Me.RadioButton2, Me.RadioButton3, Me.RadioButton4, _
                                     Me.RadioButton5, Me.RadioButton6, Me.RadioButton7, Me.RadioButton8, Me.RadioButton9, _
                                     Me.RadioButton10, Me.RadioButton11, Me.RadioButton12}
-        TextBox1.Lines(0) = "Reading Resource Types"
+        TextBox1.Lines = {"Reading Resource Types"}.Concat(TextBox1.Lines.Skip(1)).ToArray()
         Me.TextBox1.Visible = True
         Msec.msecDelay(50)
         FindResTypes()
@@ -143,12 +144,13 @@ err012:
         Next
         ListBox1.TopIndex = i1
         AddTopicsLocal()
+        ' The type shown is OurTypes entry i1, which is topic i1 + 1.
+        CurTopic = i1 + 1
         For ctr = 1 To UBound(TopicRadioButs)
             If ctr > YourTopicList.Count Then Exit For
             TopicRadioButs(ctr).Text = YourTopicList.Topics(ctr).TopicName
-            If (YourTopicList.Topics(ctr).TopicName = "text.monograph.bible") Then
+            If (ctr = CurTopic) Then
                 TopicRadioButs(ctr).Checked = True
-                CurTopic = ctr
             End If
         Next
         Me.Label14.Text = "Type Count: " & YourTopicList.Count.ToString
@@ -519,9 +521,9 @@ err014:
     End Sub
 
     Private Sub VScrollBar1_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles VScrollBar1.MouseWheel
-        ' A delta of 120 is one notch away from the user and scrolls up. Every other delta scrolls
-        ' down by one step.
-        If e.Delta = 120 Then
+        ' A positive delta is away from the user and scrolls up; a negative one scrolls down, one
+        ' step either way.
+        If e.Delta > 0 Then
             If VScrollBar1.Value - VScrollBar1.SmallChange >= 0 Then
                 VScrollBar1.Value = VScrollBar1.Value - VScrollBar1.SmallChange
             ElseIf VScrollBar1.Value - 1 >= 0 Then

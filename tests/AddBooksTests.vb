@@ -111,6 +111,10 @@ Public Class AddBooksTests
         Assert.Equal("Type Count: 3", Dialog.Label14.Text)
         Assert.Equal("Selected: #2 of 3", Dialog.Label15.Text)
         Assert.Equal("Type: text.monograph.bible", Dialog.Label16.Text)
+
+        ' More than 51 types.
+        OpenAddBooks(Enumerable.Range(1, 52).Select(Function(i) "LLS:" & i & "|type." & i & "|Book " & i).ToArray())
+        Assert.Equal("Type Count: 52", Dialog.Label14.Text)
     End Sub
 
     <Fact>
