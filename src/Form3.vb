@@ -34,7 +34,6 @@ err012:
         IsInOurList = False
     End Function
     Private OurTypes As ourTypes1
-    Private bookCnt1 As Integer = 0
 
     Public Sub FindResTypes()
         Dim resCnt As Long
@@ -78,7 +77,6 @@ err012:
         Dim ctr As Integer
         YourTopicList.Count = OurTypes.count
         ReDim YourTopicList.Topics(YourTopicList.Count)
-        YourTopicList.Count = OurTypes.count
         For ctr = 1 To OurTypes.count
             YourTopicList.Topics(ctr).TopicName = OurTypes.ResID(ctr - 1)
             YourTopicList.Topics(ctr).count = 0
@@ -87,12 +85,9 @@ err012:
 
     Private Sub Form3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim ctr As Integer
-        Dim resType As String
         Dim ResText(2) As String
         Dim i1 As Integer
-        Dim i2 As Integer
         Dim cnt As Integer
-        Dim cnt1 As Integer
         ResText(0) = "Reading Resources for this type"
         ResText(1) = " "
         ResText(2) = "Please Standby..."
@@ -121,8 +116,7 @@ err012:
         Msec.msecDelay(50)
         FindResTypes()
         If (OurTypes.count < 1) Then
-            resType = "No Resource types found"
-            MsgBox(resType)
+            MsgBox("No Resource types found")
             Form1.Show()
             Me.Close()
             FavUtils.AddBooksRead = True
@@ -399,7 +393,6 @@ err014:
         ' find radio button clicked and check if it is already checked
         Dim ctr As Integer
         Dim i1 As Integer = 0
-        Dim i2 As Integer = 0
         Dim ResText(2) As String
         ResText(0) = "Reading Resources for this type"
         ResText(1) = " "
@@ -442,7 +435,6 @@ err014:
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Dim ctr1 As Integer
-        Dim ctr As Integer
         Dim Total As Integer
         ' The hidden row 0 is removed from the selected total. For example, 5 selected rows
         ' including row 0 give 4.
@@ -460,8 +452,7 @@ err014:
         Label5.Text = Total.ToString
 
         ' This is the figure that Save compares against the 250-book limit.
-        ctr = Total + FavUtils.OurTabList.Tabs(Form1.CurTab).count
-        Label11.Text = CStr(ctr)
+        Label11.Text = CStr(Total + FavUtils.OurTabList.Tabs(Form1.CurTab).count)
 
     End Sub
 
@@ -539,7 +530,6 @@ err014:
     End Sub
 
     Private Sub VScrollBar1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles VScrollBar1.ValueChanged
-        Dim RadVal As Integer = 0
         ' Keeps the twelfth button on or before the last topic. With 20 topics, a value of 9 is
         ' pulled back to 8. The reassignment raises ValueChanged again, and that pass relabels the
         ' buttons. With 12 topics or fewer the value goes back to 0.
