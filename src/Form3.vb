@@ -189,8 +189,8 @@ err012:
         Dim rescnt1 As Integer
         Dim rescnt As Integer
         Dim result As LogosResourceInfoCollection
-        Dim ResIt As String
-        Dim ResTitle As String
+        Dim ExistsMark As String
+        Dim RowResID As String
         Dim tStrNum As Integer = 0
         Dim LogosLauncher As Logos4Lib.LogosLauncher
         Dim Logos As Logos4Lib.LogosApplication
@@ -251,19 +251,18 @@ err012:
                 msg = "Error numbering list."
                 ' Numbering runs after the sort, so the numbers follow ResourceID order.
                 For ctr = 1 To DataGridView1.RowCount - 1
-                    ResIt = " "
-                    ' Holds the resource ID from column 2. The tab's ResID array is compared from
-                    ' 1 to count.
-                    ResTitle = DataGridView1.Rows(ctr).Cells(2).Value
+                    ExistsMark = " "
+                    ' The tab's ResID array is compared from 1 to count.
+                    RowResID = DataGridView1.Rows(ctr).Cells(2).Value
                     If FavUtils.OurTabList.Tabs(Form1.CurTab).count > 0 Then
                         For rescnt1 = 1 To FavUtils.OurTabList.Tabs(Form1.CurTab).count
-                            If FavUtils.OurTabList.Tabs(Form1.CurTab).ResID(rescnt1) = ResTitle Then
-                                ResIt = "√"
+                            If FavUtils.OurTabList.Tabs(Form1.CurTab).ResID(rescnt1) = RowResID Then
+                                ExistsMark = "√"
                                 Exit For
                             End If
                         Next rescnt1
                     End If
-                    DataGridView1.Rows(ctr).SetValues(New Object() {ResIt, ctr.ToString})
+                    DataGridView1.Rows(ctr).SetValues(New Object() {ExistsMark, ctr.ToString})
                 Next ctr
                 Label4.Text = CStr(YourTopicList.Topics(tStrNum).count)
                 msg = "Error cleaning up after list."
@@ -389,7 +388,7 @@ err014:
     ''' Handles all twelve radio buttons. The sender's position is found from its Name, so renaming
     ''' a RadioButtonN control stops that button from doing anything.
     ''' </summary>
-    Private Sub RadioButton1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton3.Click, RadioButton2.Click, RadioButton1.Click, RadioButton9.Click, RadioButton8.Click, RadioButton7.Click, RadioButton6.Click, RadioButton5.Click, RadioButton4.Click, RadioButton11.Click, RadioButton10.Click, RadioButton12.Click
+    Private Sub RadioButtons_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton3.Click, RadioButton2.Click, RadioButton1.Click, RadioButton9.Click, RadioButton8.Click, RadioButton7.Click, RadioButton6.Click, RadioButton5.Click, RadioButton4.Click, RadioButton11.Click, RadioButton10.Click, RadioButton12.Click
         ' find radio button clicked and check if it is already checked
         Dim ctr As Integer
         Dim i1 As Integer = 0
@@ -545,12 +544,12 @@ err014:
     Private Sub UpdateRadioTypes()
         Dim RadVal As Integer = 0
         Dim ctr As Integer
-        Dim i3 As Integer
+        Dim TopicNum As Integer
         Dim tStr As String
         For ctr = 1 To UBound(TopicRadioButs)
             ' Radio button types with Slider control
-            i3 = IIf(ctr + Me.VScrollBar1.Value > YourTopicList.Count, YourTopicList.Count, ctr + Me.VScrollBar1.Value)
-            tStr = YourTopicList.Topics(i3).TopicName
+            TopicNum = IIf(ctr + Me.VScrollBar1.Value > YourTopicList.Count, YourTopicList.Count, ctr + Me.VScrollBar1.Value)
+            tStr = YourTopicList.Topics(TopicNum).TopicName
             TopicRadioButs(ctr).Text = tStr
             TopicRadioButs(ctr).Checked = False
             If tStr = YourTopicList.Topics(CurTopic).TopicName Then
